@@ -9,7 +9,7 @@ Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         selected_path = ""
-        password_ = ""
+        password_ = Nothing 'until a password is submitted
         agree_to_terms = "F_"
         root_option = "F_"
         txtbox_path.Text = ""
@@ -57,8 +57,12 @@ Public Class Form1
             MsgBox("Please select a file", vbOKOnly, "ERROR")
             Exit Sub
         End If
+        If password_ Is Nothing Then
+            MsgBox("Please submit a password - Password\Submit Password menu", vbOKOnly, "ERROR")
+            Exit Sub
+        End If
         Dim a As Integer
-        If (GetAttr(selected_path) = vbReadOnly) Then
+        If (GetAttr(selected_path) And vbReadOnly) = vbReadOnly Then
             a = MsgBox("THIS FILE IS READ ONLY. DO YOU WANT TO ENCODE IT ?", vbYesNo, "CONTINUE?")
             If a = vbNo Then
                 Exit Sub
@@ -85,13 +89,18 @@ Public Class Form1
             MsgBox("Please select a file", vbOKOnly, "ERROR")
             Exit Sub
         End If
-        If (GetAttr(selected_path) <> vbReadOnly) Then
+        If password_ Is Nothing Then
+            MsgBox("Please submit a password - Password\Submit Password menu", vbOKOnly, "ERROR")
+            Exit Sub
+        End If
+        If (GetAttr(selected_path) And vbReadOnly) <> vbReadOnly Then
             Dim a = MsgBox("THIS FILE SEEMS TO BE DECODED. DECODE IT AGAIN ?", vbYesNo, "CONTINUE?")
             If a = vbNo Then
                 Exit Sub
             End If
 
         End If
+        Dim attributes = GetAttr(selected_path)
         SetAttr(selected_path, vbNormal)
 
         Dim data As String = My.Computer.FileSystem.ReadAllText(selected_path)
@@ -100,7 +109,8 @@ Public Class Form1
         Try
             decryptedData = s3d.DecryptData(data)
             My.Computer.FileSystem.WriteAllText(selected_path, decryptedData, False)
-        Catch excpt As System.Security.Cryptography.CryptographicException
+        Catch excpt As Exception When TypeOf excpt Is System.Security.Cryptography.CryptographicException OrElse TypeOf excpt Is FormatException
+            SetAttr(selected_path, attributes)
             MsgBox("The data could not be decrypted with the password.")
             Exit Sub
         End Try

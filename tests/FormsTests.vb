@@ -25,7 +25,7 @@ End Class
 
 ''' <summary>
 ''' The jobs, through the forms' default instances as the program joins them. None may close a
-''' window (do_program_end ends the process) or reach a MsgBox (it waits for a click).
+''' window (do_program_end ends the process); Answer clicks through the message boxes.
 ''' </summary>
 Public Class FormsTests
     Implements IClassFixture(Of ProgramFolder)
@@ -34,6 +34,27 @@ Public Class FormsTests
     Sub New(program As ProgramFolder)
         Me.program = program
     End Sub
+
+    ''' <summary>
+    ''' Runs a click, answering each message box that it opens with the named button (or, where
+    ''' there is none, the box's last one: No or OK), and gives the boxes' titles.
+    ''' </summary>
+    Private Shared Function Answer(button As String, click As Action) As List(Of String)
+        Dim titles As New List(Of String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal).ToList()
+                    titles.Add(box.Text)
+                    Dim buttons As List(Of Button) = box.Controls.OfType(Of Button)().ToList()
+                    Call If(buttons.FirstOrDefault(Function(b) b.Text = button), buttons.Last()).PerformClick()
+                Next
+            End Sub
+        timer.Start()
+        click()
+        timer.Dispose()
+        Return titles
+    End Function
 
     <Fact>
     Sub StartShowsTheSavedPathWithItsButtonsEnabled()
@@ -55,6 +76,38 @@ Public Class FormsTests
         Form1.cmdd.PerformClick()
         Assert.Equal(text, File.ReadAllText(program.TextFile))
         Assert.Contains("---- FILE DECODED ----", Form1.Label1.Text)
+    End Sub
+
+    <Fact>
+    Sub EncodeAndDecodeAskForAPasswordUntilOneIsSubmitted()
+        ' A second start, whose Load sets the password as the program's start does.
+        Dim started As New Form1
+        started.Show()
+        started.Hide()
+        agree_to_terms = "T_"
+        Dim text As String = File.ReadAllText(program.TextFile)
+        Assert.Equal("ERROR", Assert.Single(Answer("OK", AddressOf Form1.cmde.PerformClick)))
+        Assert.Equal("ERROR", Assert.Single(Answer("OK", AddressOf Form1.cmdd.PerformClick)))
+        Assert.Equal(text, File.ReadAllText(program.TextFile))
+    End Sub
+
+    <Fact>
+    Sub ReadOnlyMarksAnEncodedFileBesideOtherAttributes()
+        ' Mono marks a file whose name begins with a dot as hidden.
+        Dim hidden As String = Path.Combine(program.Folder, ".HIDDEN.TXT")
+        File.WriteAllText(hidden, "plain text.")
+        SetAttr(hidden, vbReadOnly)
+        agree_to_terms = "T_"
+        password_ = "secret"
+        selected_path = hidden
+        Assert.Equal("CONTINUE?", Assert.Single(Answer("Yes", AddressOf Form1.cmde.PerformClick)))
+        Assert.Empty(Answer("No", AddressOf Form1.cmdd.PerformClick))
+        Assert.Equal("plain text.", File.ReadAllText(hidden))
+
+        ' Decoding a file that is not encoded, once asked, only shows the message.
+        Assert.Equal(2, Answer("Yes", AddressOf Form1.cmdd.PerformClick).Count)
+        Assert.Equal("plain text.", File.ReadAllText(hidden))
+        selected_path = program.TextFile
     End Sub
 
     <Fact>
