@@ -6,7 +6,7 @@ Public Class frmabout
     End Sub
 
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles cmd_agree.Click
+    Private Sub cmd_agree_Click(sender As Object, e As EventArgs) Handles cmd_agree.Click
         cmd_agree.Enabled = False
         agree_to_terms = "T_"
         ' Overwrites the relative file in the current working directory with the acceptance
