@@ -61,12 +61,12 @@ Public Class Form1
             MsgBox("Please submit a password - Password\Submit Password menu", vbOKOnly, "ERROR")
             Exit Sub
         End If
-        Dim a As Integer
+        Dim answer As Integer
         If (GetAttr(selected_path) And vbReadOnly) = vbReadOnly Then
-            a = MsgBox("THIS FILE IS READ ONLY. DO YOU WANT TO ENCODE IT ?", vbYesNo, "CONTINUE?")
-            If a = vbNo Then
+            answer = MsgBox("THIS FILE IS READ ONLY. DO YOU WANT TO ENCODE IT ?", vbYesNo, "CONTINUE?")
+            If answer = vbNo Then
                 Exit Sub
-            ElseIf a = vbYes Then
+            ElseIf answer = vbYes Then
                 SetAttr(selected_path, vbNormal)
             End If
         End If
@@ -94,8 +94,7 @@ Public Class Form1
             Exit Sub
         End If
         If (GetAttr(selected_path) And vbReadOnly) <> vbReadOnly Then
-            Dim a = MsgBox("THIS FILE SEEMS TO BE DECODED. DECODE IT AGAIN ?", vbYesNo, "CONTINUE?")
-            If a = vbNo Then
+            If MsgBox("THIS FILE SEEMS TO BE DECODED. DECODE IT AGAIN ?", vbYesNo, "CONTINUE?") = vbNo Then
                 Exit Sub
             End If
 
